@@ -51,7 +51,7 @@ Partial Class MainForm
         Me.MinimizeBox = False
         Me.Name = "MainForm"
         Me.ShowInTaskbar = False
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
         Me.Text = "Audi A4 Animation"
         Me.ResumeLayout(False)
 

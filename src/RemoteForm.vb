@@ -2,14 +2,12 @@ Imports System.IO.Ports
 Public Class RemoteForm
 
 #Region "  Form Load  "
-    Private Sub ControlForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Application.Exit()
-    End Sub
     Private Sub ControlForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
     Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling keeps the form alive; minimizing then lets SizeChanged hide it to the
         ' notification area.
+        If e.CloseReason = CloseReason.ApplicationExitCall Then Return
         e.Cancel = True
         WindowState = FormWindowState.Minimized
     End Sub
@@ -74,8 +72,8 @@ Public Class RemoteForm
     Private Sub ExitToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExitToolStripMenuItem.Click
         ' Hiding the icon first keeps it from lingering in the notification area.
         NotifyIcons.Visible = False
-        Application.Exit()
         Application.DoEvents()
+        Application.Exit()
     End Sub
 
     Private Sub StartToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartToolStripMenuItem.Click

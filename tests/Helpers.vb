@@ -1,0 +1,61 @@
+Imports System.Reflection
+Imports System.Runtime.ExceptionServices
+Imports System.Threading
+
+''' <summary>
+''' Runs each test on a user-interface thread of its own, where the forms' default instances are
+''' new, and reaches the forms' protected event raisers and the car's spin state.
+''' </summary>
+Friend Module Helpers
+
+    Sub OnNewUiThread(ByVal test As Action)
+        Dim failure As ExceptionDispatchInfo = Nothing
+        Dim ui As New Thread(Sub()
+                                 Try
+                                     test()
+                                 Catch e As Exception
+                                     failure = ExceptionDispatchInfo.Capture(e)
+                                 Finally
+                                     For Each form In Application.OpenForms.Cast(Of Form).ToList()
+                                         form.Dispose()
+                                     Next
+                                 End Try
+                             End Sub)
+        ui.SetApartmentState(ApartmentState.STA)
+        ui.Start()
+        Assert.True(ui.Join(20000), "The test's user-interface thread did not end.")
+        If failure IsNot Nothing Then failure.Throw()
+    End Sub
+
+    ''' <summary>Shows the car as My.Application does at start, and returns it.</summary>
+    Function StartCar() As MainForm
+        MyProject.Forms.MainForm.Show()
+        Return MyProject.Forms.MainForm
+    End Function
+
+    Sub Raise(ByVal target As Object, ByVal raiser As String, ByVal e As EventArgs)
+        target.GetType().GetMethod(raiser, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, {e})
+    End Sub
+
+    Property SpinState(ByVal car As MainForm) As Integer
+        Get
+            Return SpinField.GetValue(car)
+        End Get
+        Set(ByVal value As Integer)
+            SpinField.SetValue(car, value)
+        End Set
+    End Property
+
+    Private ReadOnly SpinField As FieldInfo = GetType(MainForm).GetField("SpinInteger", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+    ''' <summary>Handles the window system's messages until the condition holds or 5 seconds pass.</summary>
+    Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean
+        Dim timer = Stopwatch.StartNew()
+        While Not condition() AndAlso timer.ElapsedMilliseconds < 5000
+            Application.DoEvents()
+            Thread.Sleep(20)
+        End While
+        Return condition()
+    End Function
+
+End Module

@@ -79,6 +79,8 @@ Public Partial Class MainForm
             End If
             ' memDc is always deleted, whether or not a bitmap was created.
             Win32.DeleteDC(memDc)
+            ' Each caller passes a new Bitmap from My.Resources, which is freed here once drawn.
+            bitmap.Dispose()
         End Try
     End Sub
 	

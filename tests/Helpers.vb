@@ -4,7 +4,8 @@ Imports System.Threading
 
 ''' <summary>
 ''' Runs each test on a user-interface thread of its own, where the forms' default instances are
-''' new, and reaches the forms' protected event raisers and the car's spin state.
+''' new, and reaches the forms' protected event raisers, the car's spin state and the images that
+''' My.Resources hands out.
 ''' </summary>
 Friend Module Helpers
 
@@ -19,6 +20,7 @@ Friend Module Helpers
                                      For Each form In Application.OpenForms.Cast(Of Form).ToList()
                                          form.Dispose()
                                      Next
+                                     ResourcesField.SetValue(Nothing, Nothing)
                                  End Try
                              End Sub)
         ui.SetApartmentState(ApartmentState.STA)
@@ -47,6 +49,34 @@ Friend Module Helpers
     End Property
 
     Private ReadOnly SpinField As FieldInfo = GetType(MainForm).GetField("SpinInteger", BindingFlags.Instance Or BindingFlags.NonPublic)
+
+    ''' <summary>
+    ''' From here on, My.Resources hands out its images through a resource manager that keeps
+    ''' each one in the returned list.
+    ''' </summary>
+    Function RecordFrames() As List(Of Bitmap)
+        Dim manager As New RecordingResources()
+        ResourcesField.SetValue(Nothing, manager)
+        Return manager.Given
+    End Function
+
+    Private ReadOnly ResourcesField As FieldInfo = GetType(Global.Audi_A4_Animation.My.Resources.Resources).GetField("resourceMan", BindingFlags.Static Or BindingFlags.NonPublic)
+
+    Private Class RecordingResources
+        Inherits Resources.ResourceManager
+
+        Public ReadOnly Given As New List(Of Bitmap)
+
+        Sub New()
+            MyBase.New("Audi_A4_Animation.Resources", GetType(MainForm).Assembly)
+        End Sub
+
+        Public Overrides Function GetObject(ByVal name As String, ByVal culture As Globalization.CultureInfo) As Object
+            Dim image = MyBase.GetObject(name, culture)
+            Given.Add(image)
+            Return image
+        End Function
+    End Class
 
     ''' <summary>Handles the window system's messages until the condition holds or 5 seconds pass.</summary>
     Function WaitFor(ByVal condition As Func(Of Boolean)) As Boolean

@@ -62,8 +62,11 @@ Public Class JobTests
         OnNewUiThread(Sub()
                           Dim car = StartCar()
                           SpinState(car) = 5
+                          Dim frames = RecordFrames()
                           Raise(car.TimerSpin, "OnTick", EventArgs.Empty)
                           Assert.Equal(6, SpinState(car))
+                          ' The frame that a tick draws is disposed once drawn.
+                          Assert.Throws(Of ArgumentException)(Function() frames.Single().Width)
                           MyProject.Forms.RemoteForm.RadioStanga.Checked = True
                           Raise(car.TimerSpin, "OnTick", EventArgs.Empty)
                           Assert.Equal(5, SpinState(car))

@@ -33,7 +33,8 @@ Public Partial Class MainForm
         ' The location is set before this call because SetBitmap places the layered window at
         ' Me.Left and Me.Top.
         SetBitmap(My.Resources.frame1, 255)
-        SpinInteger = 2
+        ' State 39 is the one that shows frame1, so the first tick steps on from it either way.
+        SpinInteger = 39
     End Sub
 	
     Public Sub SetBitmap(ByVal bitmap As Bitmap, ByVal opacity As Byte)

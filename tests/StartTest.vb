@@ -6,8 +6,8 @@ Public Class StartTest
                           Dim car = StartCar()
                           Assert.True(MyProject.Forms.RemoteForm.Visible)
                           Assert.Equal(New Point(0, Screen.PrimaryScreen.WorkingArea.Height - 157), car.Location)
-                          ' DetectPlayArea moves on to state 2 once frame1 is drawn.
-                          Assert.Equal(2, SpinState(car))
+                          ' DetectPlayArea leaves state 39, the one that shows frame1.
+                          Assert.Equal(39, SpinState(car))
                       End Sub)
     End Sub
 

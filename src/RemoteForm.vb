@@ -2,16 +2,16 @@ Imports System.IO.Ports
 Public Class RemoteForm
 
 #Region "  Form Load  "
-    Private Sub ControlForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub RemoteForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
     End Sub
-    Private Sub MainForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub RemoteForm_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         ' Cancelling keeps the form alive; minimizing then lets SizeChanged hide it to the
         ' notification area.
         If e.CloseReason = CloseReason.ApplicationExitCall Then Return
         e.Cancel = True
         WindowState = FormWindowState.Minimized
     End Sub
-    Private Sub MainForm_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
+    Private Sub RemoteForm_SizeChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.SizeChanged
         If Me.WindowState = FormWindowState.Minimized Then
             ' Once hidden, the form is reachable only through the notification icon menu, whose
             ' Open item reverses these steps.
@@ -19,7 +19,7 @@ Public Class RemoteForm
             Visible = False
         End If
     End Sub
-    Private Sub MainForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+    Private Sub RemoteForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
         If (WindowState = FormWindowState.Normal) Or (WindowState = FormWindowState.Maximized) Then
             Return
         ElseIf WindowState = FormWindowState.Minimized Then

@@ -35,7 +35,7 @@ Partial Class RemoteForm
         Me.NumPixelPerMove = New System.Windows.Forms.NumericUpDown()
         Me.OpenFileDial = New System.Windows.Forms.OpenFileDialog()
         Me.NotifyIcons = New System.Windows.Forms.NotifyIcon(Me.components)
-        Me.TryContext = New System.Windows.Forms.ContextMenuStrip(Me.components)
+        Me.TrayContext = New System.Windows.Forms.ContextMenuStrip(Me.components)
         Me.OpenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.StartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -50,7 +50,7 @@ Partial Class RemoteForm
         Me.GroupBox2.SuspendLayout()
         Me.GroupBox1.SuspendLayout()
         CType(Me.NumPixelPerMove, System.ComponentModel.ISupportInitialize).BeginInit()
-        Me.TryContext.SuspendLayout()
+        Me.TrayContext.SuspendLayout()
         Me.SuspendLayout()
         '
         'GroupBox2
@@ -165,17 +165,17 @@ Partial Class RemoteForm
         '
         'NotifyIcons
         '
-        Me.NotifyIcons.ContextMenuStrip = Me.TryContext
+        Me.NotifyIcons.ContextMenuStrip = Me.TrayContext
         Me.NotifyIcons.Icon = CType(resources.GetObject("NotifyIcons.Icon"), System.Drawing.Icon)
         Me.NotifyIcons.Text = "Audi A4 - Remote"
         Me.NotifyIcons.Visible = True
         '
-        'TryContext
+        'TrayContext
         '
-        Me.TryContext.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
-        Me.TryContext.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.ToolStripSeparator1, Me.StartToolStripMenuItem, Me.StopToolStripMenuItem, Me.ToolStripSeparator2, Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
-        Me.TryContext.Name = "TryContext"
-        Me.TryContext.Size = New System.Drawing.Size(161, 224)
+        Me.TrayContext.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(238, Byte))
+        Me.TrayContext.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OpenToolStripMenuItem, Me.ToolStripSeparator1, Me.StartToolStripMenuItem, Me.StopToolStripMenuItem, Me.ToolStripSeparator2, Me.BackToolStripMenuItem, Me.ForwardToolStripMenuItem, Me.ToolStripSeparator3, Me.ExitToolStripMenuItem})
+        Me.TrayContext.Name = "TrayContext"
+        Me.TrayContext.Size = New System.Drawing.Size(161, 224)
         '
         'OpenToolStripMenuItem
         '
@@ -285,7 +285,7 @@ Partial Class RemoteForm
         Me.GroupBox1.ResumeLayout(False)
         Me.GroupBox1.PerformLayout()
         CType(Me.NumPixelPerMove, System.ComponentModel.ISupportInitialize).EndInit()
-        Me.TryContext.ResumeLayout(False)
+        Me.TrayContext.ResumeLayout(False)
         Me.ResumeLayout(False)
         Me.PerformLayout()
 
@@ -303,7 +303,7 @@ Partial Class RemoteForm
     Friend WithEvents cbTopMost As System.Windows.Forms.CheckBox
     Friend WithEvents radioStop As System.Windows.Forms.RadioButton
     Friend WithEvents NotifyIcons As System.Windows.Forms.NotifyIcon
-    Friend WithEvents TryContext As System.Windows.Forms.ContextMenuStrip
+    Friend WithEvents TrayContext As System.Windows.Forms.ContextMenuStrip
     Friend WithEvents OpenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents StartToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

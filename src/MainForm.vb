@@ -2,16 +2,16 @@ Imports System.Drawing
 
 Public Partial Class MainForm
 	
-	Dim bit As Integer
-	Dim p1 As Point
-    Dim p2 As Point
+	Dim dragging As Integer
+	Dim dragStart As Point
+    Dim grabPoint As Point
     ''' <summary>
     ''' Spin state from 1 to 39. State n selects frame n+1, and state 39 selects frame1.
     ''' </summary>
     Dim SpinInteger As Integer = 1
     Public xOrizontal As Integer
     Public yVertical As Integer
-    Public xOrz As Integer
+    Public workingWidth As Integer
     Public xVert As Integer
 
 	Private Sub MainForm_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -25,7 +25,7 @@ Public Partial Class MainForm
     End Sub
 	
     Sub DetectPlayArea()
-        xOrz = My.Computer.Screen.WorkingArea.Width
+        workingWidth = My.Computer.Screen.WorkingArea.Width
         xVert = Val(My.Computer.Screen.WorkingArea.Height) - Val(Me.Width) - 20
         ' The form's top edge is placed 157 pixels above the bottom of the working area. For
         ' example, with a working-area height of 1040 it sits at Y = 883.
@@ -86,24 +86,24 @@ Public Partial Class MainForm
     End Sub
 	
     ''' <summary>
-    ''' bit is 1 only while a mouse button is held on the form, and p2 holds the grab point in form
-    ''' coordinates.
+    ''' dragging is 1 only while a mouse button is held on the form, and grabPoint holds the grab
+    ''' point in form coordinates.
     ''' </summary>
     Private Sub MainForm_MouseDown(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseDown
-        bit = 1
-        p1 = Me.Location
-        p2 = e.Location
+        dragging = 1
+        dragStart = Me.Location
+        grabPoint = e.Location
     End Sub
 	
     Private Sub MainForm_MouseMove(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseMove
         ' e.Location is relative to the form, so the difference from the grab point is the
         ' distance the pointer moved. For example, grabbed at (100, 50) and now at (105, 48), the
         ' form moves by (5, -2). Because the form follows the pointer, e.Location keeps returning
-        ' to near p2.
-        If bit = 1 Then Me.Location += CType(e.Location, Size) - CType(p2, Size)
+        ' to near grabPoint.
+        If dragging = 1 Then Me.Location += CType(e.Location, Size) - CType(grabPoint, Size)
     End Sub
     Private Sub MainForm_MouseUp(ByVal sender As Object, ByVal e As MouseEventArgs) Handles MyBase.MouseUp
-        bit = 0
+        dragging = 0
     End Sub
 	
     ''' <summary>
@@ -398,7 +398,7 @@ Public Partial Class MainForm
 
             ' Once the form has moved past the right edge of the working area, it jumps to just
             ' beyond the left edge. For example, a 450-pixel-wide form restarts at X = -470.
-            If Val(Me.Location.X) > xOrz Then
+            If Val(Me.Location.X) > workingWidth Then
 
                 xOrizontal = 0 - Val(Me.Width) - 20
                 yVertical = Me.Location.Y

@@ -26,10 +26,10 @@ Public Partial Class MainForm
 	
     Sub DetectPlayArea()
         workingWidth = My.Computer.Screen.WorkingArea.Width
-        xVert = Val(My.Computer.Screen.WorkingArea.Height) - Val(Me.Width) - 20
+        xVert = My.Computer.Screen.WorkingArea.Height - Me.Width - 20
         ' The form's top edge is placed 157 pixels above the bottom of the working area. For
         ' example, with a working-area height of 1040 it sits at Y = 883.
-        Me.Location = New Point(0, Val(Val(My.Computer.Screen.WorkingArea.Height) - Val(157)))
+        Me.Location = New Point(0, My.Computer.Screen.WorkingArea.Height - 157)
         ' The location is set before this call because SetBitmap places the layered window at
         ' Me.Left and Me.Top.
         SetBitmap(My.Resources.frame1, 255)
@@ -398,9 +398,9 @@ Public Partial Class MainForm
 
             ' Once the form has moved past the right edge of the working area, it jumps to just
             ' beyond the left edge. For example, a 450-pixel-wide form restarts at X = -470.
-            If Val(Me.Location.X) > workingWidth Then
+            If Me.Location.X > workingWidth Then
 
-                xOrizontal = 0 - Val(Me.Width) - 20
+                xOrizontal = 0 - Me.Width - 20
                 yVertical = Me.Location.Y
                 Me.Location = New Point(xOrizontal, yVertical)
 
@@ -408,7 +408,7 @@ Public Partial Class MainForm
 
                 ' The step size comes from the control window on every tick, so changing it takes
                 ' effect immediately.
-                xOrizontal = xOrizontal + Val(RemoteForm.NumPixelPerMove.Value)
+                xOrizontal = xOrizontal + RemoteForm.NumPixelPerMove.Value
                 yVertical = Me.Location.Y
                 Me.Location = New Point(xOrizontal, yVertical)
 
@@ -418,15 +418,15 @@ Public Partial Class MainForm
 
             ' Once the whole form is off the left edge, it jumps to the right edge of the working
             ' area. For example, with a 450-pixel width this happens when X is less than -450.
-            If Val(Me.Location.X) < Val(Val(0) - Val(Me.Width)) Then
+            If Me.Location.X < 0 - Me.Width Then
 
-                xOrizontal = Val(My.Computer.Screen.WorkingArea.Width)
+                xOrizontal = My.Computer.Screen.WorkingArea.Width
                 yVertical = Me.Location.Y
                 Me.Location = New Point(xOrizontal, yVertical)
 
             Else
 
-                xOrizontal = xOrizontal - Val(RemoteForm.NumPixelPerMove.Value)
+                xOrizontal = xOrizontal - RemoteForm.NumPixelPerMove.Value
                 yVertical = Me.Location.Y
                 Me.Location = New Point(xOrizontal, yVertical)
 

@@ -44,10 +44,10 @@ Public Class RemoteForm
     End Sub
     Private Sub btnUp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnUp.Click
         ' Screen Y grows downward, so Y 200 becomes 199 and the car moves up one pixel.
-        MainForm.Location = New Point(MainForm.Location.X, Val(Val(MainForm.Location.Y) - Val(1)))
+        MainForm.Location = New Point(MainForm.Location.X, MainForm.Location.Y - 1)
     End Sub
     Private Sub btnDown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDown.Click
-        MainForm.Location = New Point(MainForm.Location.X, Val(Val(MainForm.Location.Y) + Val(1)))
+        MainForm.Location = New Point(MainForm.Location.X, MainForm.Location.Y + 1)
     End Sub
     Private Sub cbTopMost_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cbTopMost.CheckedChanged
         If cbTopMost.Checked = True Then

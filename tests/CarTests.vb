@@ -1,4 +1,4 @@
-Public Class JobTests
+Public Class CarTests
 
     <Fact>
     Public Sub StartAndStopRunAndHaltBothTimersFromTheRemoteAndTheTrayMenu()
